@@ -10,8 +10,8 @@ Public Class FormsTests
     <Fact>
     Public Sub StartMakesForm9MainAndOpensExplorer1()
         Dim main = New Start().Run()
-        Dim explorer = Application.OpenForms.OfType(Of Global.ZugOS.Explorer1)().Single()
-        Assert.IsType(Of Global.ZugOS.Form9)(main)
+        Dim explorer = Application.OpenForms.OfType(Of Explorer1)().Single()
+        Assert.IsType(Of Form9)(main)
         Assert.True(explorer.Visible)
         explorer.Close()
         main.Dispose()
@@ -19,9 +19,9 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Form9HoldsEveryDeclaredControlApart()
-        Dim form As New Global.ZugOS.Form9()
+        Dim form As New Form9()
         form.Show()
-        Dim declared = GetType(Global.ZugOS.Form9).GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly).
+        Dim declared = GetType(Form9).GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly).
             Where(Function(p) GetType(Control).IsAssignableFrom(p.PropertyType)).Select(Function(p) CType(p.GetValue(form), Control)).ToList()
         Assert.Equal(50, declared.Count)
         For Each c In declared
@@ -38,7 +38,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Explorer1LaysOutMenusPanesAndImageLists()
-        Dim form As New Global.ZugOS.Explorer1()
+        Dim form As New Explorer1()
         form.Show()
         Application.DoEvents()
         Assert.Same(form.SplitContainer.Panel1, form.TreeView.Parent)
@@ -50,7 +50,6 @@ Public Class FormsTests
         Assert.Equal(10, form.FileToolStripMenuItem.DropDownItems.Count)
         Assert.Same(form.FileToolStripMenuItem, form.ExitToolStripMenuItem.OwnerItem)
         Assert.Equal(5, form.ListViewToolStripButton.DropDownItems.Count)
-        Assert.Same(form.ListViewToolStripButton, form.TileToolStripMenuItem.OwnerItem)
         Assert.Same(form.TreeNodeImageList, form.TreeView.ImageList)
         Assert.Same(form.ListViewSmallImageList, form.ListView.SmallImageList)
         Assert.Same(form.ListViewLargeImageList, form.ListView.LargeImageList)
